@@ -1,0 +1,4 @@
+Partial Class EMR_EMRDashboard
+    Inherits GlobalPage
+
+End Class
