@@ -25,7 +25,7 @@ Namespace ASP
                 Global.ASP.emr_emrdashboard_aspx.__stringResource = Me.ReadStringResource
                 ' An edit to any file in this list invalidates this page type. That includes the
                 ' master page and the Alerts and ToolBar user controls it pulls in.
-                Global.ASP.emr_emrdashboard_aspx.__fileDependencies = Global.System.Web.UI.TemplateControl.GetWrappedFileDependencies(New String() {"~/EMR/EMRDashboard.aspx", "~/EMR/DoctorHome.master", "~/EMR/DoctorHome.master.vb", "~/UIComponents/Alerts.ascx", "~/UIComponents/Alerts.ascx.vb", "~/UIComponents/ToolBar.ascx", "~/UIComponents/ToolBar.ascx.vb", "~/EMR/EMRDashboard.aspx.vb"})
+                Global.ASP.emr_emrdashboard_aspx.__fileDependencies = Me.GetWrappedFileDependencies(New String() {"~/EMR/EMRDashboard.aspx", "~/EMR/DoctorHome.master", "~/EMR/DoctorHome.master.vb", "~/UIComponents/Alerts.ascx", "~/UIComponents/Alerts.ascx.vb", "~/UIComponents/ToolBar.ascx", "~/UIComponents/ToolBar.ascx.vb", "~/EMR/EMRDashboard.aspx.vb"})
                 Global.ASP.emr_emrdashboard_aspx.__initialized = true
             End If
             ' ScriptTimeout is in seconds, so 30,000,000 s / 86,400 ≈ 347 days. It applies to the
@@ -52,10 +52,10 @@ Namespace ASP
         End Sub
         
         Private Sub __RenderContent1(ByVal __w As Global.System.Web.UI.HtmlTextWriter, ByVal parameterContainer As Global.System.Web.UI.Control)
-            ' The resource reads must stay contiguous. 0+1383 = 1383, 1383+119601 = 120984, and
-            ' 120984+7115 = 128099, which is where the literal in __BuildControlContent2 starts.
+            ' The resource reads must stay contiguous. 0+109 = 109, 109+273 = 382, and
+            ' 382+17 = 399, which is where the literal in __BuildControlContent2 starts.
             ' Changing any length means shifting every later offset.
-            Me.WriteUTF8ResourceString(__w, 0, 1383, true)
+            Me.WriteUTF8ResourceString(__w, 0, 109, true)
             ' The invariant culture keeps "/" literal. Under the current culture, "/" in a format
             ' string becomes the culture's date separator, such as "." or "-". The date is the
             ' server's local date, not the browser's.
@@ -65,12 +65,12 @@ Namespace ASP
             ' holds only digits and slashes, so it cannot end the single-quoted script string.
             __w.Write("'"&Global.Microsoft.VisualBasic.ChrW(41)&";"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"            $("&Global.Microsoft.VisualBasic.ChrW(39)&Global.Microsoft.VisualBasic.ChrW(35)&"txtTDate"&Global.Microsoft.VisualBasic.ChrW(39)&").val("&Global.Microsoft.VisualBasic.ChrW(39))
             __w.Write(Global.System.DateTime.Today.ToString("dd/MM/yyyy", Global.System.Globalization.CultureInfo.InvariantCulture))
-            Me.WriteUTF8ResourceString(__w, 1383, 119601, true)
+            Me.WriteUTF8ResourceString(__w, 109, 273, true)
             ' The session value is written exactly as stored, with no encoding. If "DoCode" is
             ' absent, Write(Object) writes nothing and leaves an empty slot in the surrounding
             ' markup.
             __w.Write(Session("DoCode"))
-            Me.WriteUTF8ResourceString(__w, 120984, 7115, true)
+            Me.WriteUTF8ResourceString(__w, 382, 17, true)
         End Sub
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -321,7 +321,7 @@ Namespace ASP
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub __BuildControlContent2(ByVal __ctrl As Global.System.Web.UI.Control)
             Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
-            __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(128099, 281, true))
+            __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(399, 93, true))
             Dim __ctrl1 As Global.System.Web.UI.UpdatePanel
             __ctrl1 = Me.__BuildControlUpdatePanel1
             __parser.AddParsedSubObject(__ctrl1)
