@@ -9,7 +9,7 @@ mkdir -p obj
 fastcgi-mono-server4 /applications=/:"$PWD/src/" /socket=tcp:127.0.0.1:9000 &
 fastcgi=$!
 nginx -p "$PWD/" -c nginx.conf &
-trap "kill $fastcgi $!" EXIT
+trap "kill $fastcgi $!; wait" EXIT
 [ $# -gt 0 ] || { wait; exit; }
 for i in $(seq 120); do
   curl -sf -o /dev/null http://127.0.0.1:8080/EMR/EMRDashboard.aspx && break
