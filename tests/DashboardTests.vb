@@ -1,8 +1,3 @@
-Imports System.Collections.Generic
-Imports System.Net
-Imports System.Net.Http
-Imports System.Text.RegularExpressions
-Imports Xunit
 
 ''' <summary>
 ''' Talks HTTP to the dashboard served by start.sh at http://127.0.0.1:8080.
