@@ -1,4 +1,3 @@
-
 ''' <summary>
 ''' Talks HTTP to the dashboard served by start.sh at http://127.0.0.1:8080.
 ''' </summary>
