@@ -41,8 +41,7 @@ Namespace ASP
         ''' </summary>
         Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
             Get
-                Dim autoEventWireup As Boolean = false
-                Return autoEventWireup
+                Return false
             End Get
         End Property
         
@@ -401,8 +400,7 @@ Namespace ASP
         Public Overrides Function GetTypeHashCode() As Integer
             ' This constant identifies the page's control hierarchy and is checked against posted
             ' view state. It must change whenever that hierarchy changes.
-            Dim hashCode As Integer = -1938253250
-            Return hashCode
+            Return -1938253250
         End Function
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -423,9 +421,7 @@ Namespace __ASP
         ''' The page instance is created directly, with no reflection.
         ''' </summary>
         Public Shared Function Create_ASP_emr_emrdashboard_aspx() As Object
-            Dim o As Object
-            o = New Global.ASP.emr_emrdashboard_aspx
-            Return o
+            Return New Global.ASP.emr_emrdashboard_aspx
         End Function
     End Class
 End Namespace
